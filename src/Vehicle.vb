@@ -1,0 +1,28 @@
+Class Vehicle
+    Private strColor As String
+    Private strMake As String
+    Private strModel As String
+    Private strNumber As String
+    Private intYear As Integer
+    Private dblMileage As Double
+    ''' <summary>
+    ''' Typed as Object, so the flag accepts any value, including Nothing, with no conversion to
+    ''' Boolean.
+    ''' </summary>
+    Private [checked] As Object
+    Private decStandardPrice As Decimal
+
+    ''' <summary>
+    ''' Me. is required here because the parameters shadow the fields.
+    ''' </summary>
+    Sub New(strColor As String, strMake As String, strModel As String, strNumber As String, intYear As Integer, dblMileage As Double, checked As Object, decStandardPrice As Decimal)
+        Me.strColor = strColor
+        Me.strMake = strMake
+        Me.strModel = strModel
+        Me.strNumber = strNumber
+        Me.intYear = intYear
+        Me.dblMileage = dblMileage
+        Me.[checked] = checked
+        Me.decStandardPrice = decStandardPrice
+    End Sub
+End Class
