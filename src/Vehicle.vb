@@ -9,7 +9,7 @@ Class Vehicle
     ''' Typed as Object, so the flag accepts any value, including Nothing, with no conversion to
     ''' Boolean.
     ''' </summary>
-    Private [checked] As Object
+    Private checked As Object
     Private decStandardPrice As Decimal
 
     ''' <summary>
@@ -22,7 +22,7 @@ Class Vehicle
         Me.strNumber = strNumber
         Me.intYear = intYear
         Me.dblMileage = dblMileage
-        Me.[checked] = checked
+        Me.checked = checked
         Me.decStandardPrice = decStandardPrice
     End Sub
 End Class

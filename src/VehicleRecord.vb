@@ -5,7 +5,7 @@ Class VehicleRecord
     Private strNumber As String
     Private intYear As Integer
     Private dblMileage As Double
-    Private [checked] As Object
+    Private checked As Object
     Private decStandardPrice As Decimal
 
     ''' <summary>
@@ -19,7 +19,7 @@ Class VehicleRecord
         Me.strNumber = strNumber
         Me.intYear = intYear
         Me.dblMileage = dblMileage
-        Me.[checked] = checked
+        Me.checked = checked
         Me.decStandardPrice = decStandardPrice
     End Sub
 End Class
